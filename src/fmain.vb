@@ -129,6 +129,7 @@ Public Class fmain
 
     Private Sub fmain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         votroncanh()
+        data.thisdataset = Me.DataSet1
         data.docdulieu(Me.DataSet1)
     End Sub
 
@@ -195,7 +196,6 @@ Public Class fmain
     ''' </summary>
     Private Sub fmain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Me.Album_thumuc1.Album1.docdanhsach_album()
-        data.thisdataset = Me.DataSet1
     End Sub
 
     Private Sub SplitContainer1_SplitterMoved(ByVal sender As System.Object, ByVal e As System.Windows.Forms.SplitterEventArgs) Handles SplitContainer1.SplitterMoved
