@@ -76,7 +76,12 @@ Public Class listboxpic
         Next
     End Sub
     Public Sub clearlist()
+        Dim rows() As Control = Me.Controls.Cast(Of Control).ToArray()
         Me.Controls.Clear()
+        ' The rows taken out are disposed too, or they are still painted without a Parent.
+        For Each row As Control In rows
+            row.Dispose()
+        Next
     End Sub
     ''' <summary>
     ''' If the rows are taller than the panel, 20 pixels are left for the scrollbar: 10 rows of 26
