@@ -43,7 +43,7 @@ Public Class directorytree
     ''' with whatever children were added.
     ''' </summary>
     Private Sub fill(ByVal dirnode As TreeNode)
-        Dim di As New IO.DirectoryInfo(dirnode.FullPath)
+        Dim di As New IO.DirectoryInfo(dirnode.FullPath.Replace(Treefiles.PathSeparator & Treefiles.PathSeparator, Treefiles.PathSeparator))
         Dim chdi As IO.DirectoryInfo
         Dim child As TreeNode
         Try
@@ -67,6 +67,8 @@ Public Class directorytree
         Dim drives() As String = IO.Directory.GetLogicalDrives
         Dim dr As String
         Dim dn As TreeNode
+        ' Node paths are joined with this system's separator, so FullPath is a path it can open.
+        Treefiles.PathSeparator = IO.Path.DirectorySeparatorChar
         For Each dr In drives
             dn = New TreeNode(dr)
             dn.ForeColor = Color.Blue
@@ -98,8 +100,8 @@ Public Class directorytree
         Dim dir() As String
         Try
             ' Drive nodes end in a separator, so FullPath doubles it, e.g. "C:\" + "\" + "Music"
-            ' gives "C:\\Music".
-            dir = IO.Directory.GetFiles(Me.Treefiles.SelectedNode.FullPath.Replace("\\", "\"))
+            ' gives "C:\\Music", or "/" + "/" + "home" gives "//home".
+            dir = IO.Directory.GetFiles(Me.Treefiles.SelectedNode.FullPath.Replace(Treefiles.PathSeparator & Treefiles.PathSeparator, Treefiles.PathSeparator))
             For Each chiso In dir
                 ' Extensions are upper-cased so ".mp3" and ".MP3" both match.
                 KL = IO.Path.GetExtension(chiso).ToUpper
@@ -158,7 +160,7 @@ Public Class directorytree
     Private Sub cnd_luualbum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Picturebutton1.Click
         taoalbum.dtset = fmain.DataSet1
         Try
-            taoalbum.tbox_thumucnhac.Text = Treefiles.SelectedNode.FullPath.Replace("\\", "\")
+            taoalbum.tbox_thumucnhac.Text = Treefiles.SelectedNode.FullPath.Replace(Treefiles.PathSeparator & Treefiles.PathSeparator, Treefiles.PathSeparator)
             taoalbum.albumId = -1
             ' The album name defaults to the last folder in the path.
             taoalbum.tbox_tenalbum.Text = IO.Path.GetFileName(taoalbum.tbox_thumucnhac.Text)
