@@ -152,11 +152,23 @@ Public Class manhinh
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
-        Process.Start("http://velretor.example")
+        motrangweb()
     End Sub
 
     Private Sub manhinh_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Click
-        Process.Start("http://velretor.example")
+        motrangweb()
+    End Sub
+
+    ''' <summary>
+    ''' Mono's shell execute finds xdg-open for a link but does not run it, so there the link is
+    ''' handed to xdg-open itself.
+    ''' </summary>
+    Private Sub motrangweb()
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", "http://velretor.example")
+        Else
+            Process.Start("http://velretor.example")
+        End If
     End Sub
 
     Private Sub manhinh_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
