@@ -33,10 +33,7 @@ Public Class JobTests
         Dim fresh As String = Path.Combine(folder, "fresh")
         Using started As Process = launch(fresh)
             Try
-                Dim until As Date = Now.AddSeconds(20)
-                While Not File.Exists(Path.Combine(fresh, "data.xml")) AndAlso Now < until
-                    Thread.Sleep(100)
-                End While
+                waitfile(Path.Combine(fresh, "data.xml"))
                 Thread.Sleep(500)
                 Assert.False(started.HasExited)
                 Assert.Empty(XDocument.Load(Path.Combine(fresh, "data.xml")).Root.Elements())
@@ -289,7 +286,9 @@ Public Class JobTests
     <Fact> Public Sub J17_the_exit_button_ends_the_program()
         Using started As Process = launch(Path.Combine(folder, "exit"))
             Try
-                Thread.Sleep(4000)
+                ' data.xml is written at load; the window shows just after.
+                waitfile(Path.Combine(folder, "exit", "data.xml"))
+                Thread.Sleep(2000)
                 Assert.False(started.HasExited)
                 pointerclick(exitpoint)
                 Assert.True(started.WaitForExit(10000))
@@ -304,10 +303,7 @@ Public Class JobTests
         For Each target As Control In {ui(Function() CType(f.Manhinh, Control)), ui(Function() CType(f.Manhinh.PictureBox1, Control))}
             File.Delete(opened)
             ui(Sub() click(target))
-            Dim until As Date = Now.AddSeconds(10)
-            While Not File.Exists(opened) AndAlso Now < until
-                Thread.Sleep(50)
-            End While
+            waitfile(opened)
             Assert.Equal("http://velretor.example", File.ReadAllText(opened).Trim())
         Next
     End Sub

@@ -233,6 +233,13 @@ Public Module Program
         XFlush(display())
     End Sub
 
+    Public Sub waitfile(name As String)
+        Dim until As Date = Now.AddSeconds(20)
+        While Not File.Exists(name) AndAlso Now < until
+            Thread.Sleep(50)
+        End While
+    End Sub
+
     ''' <summary>Starts vcd2.exe as a process in a new, empty working folder.</summary>
     Public Function launch(workfolder As String) As Process
         Directory.CreateDirectory(workfolder)
