@@ -88,7 +88,6 @@ Partial Class taoalbum
         '
         'cmdbt_OK
         '
-        Me.cmdbt_OK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.cmdbt_OK.Location = New System.Drawing.Point(163, 150)
         Me.cmdbt_OK.Name = "cmdbt_OK"
         Me.cmdbt_OK.Size = New System.Drawing.Size(96, 28)

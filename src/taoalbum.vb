@@ -15,8 +15,7 @@ Public Class taoalbum
     Private Sub cmdbt_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdbt_OK.Click
         If tbox_tenalbum.Text = "" Then
             MsgBox("Chưa nhập tên Album, Xin nhập một tên mới")
-            ' The OK button's DialogResult would otherwise close the form, so None keeps it open
-            ' for correction.
+            ' None keeps the form open for correction; only a saved album sets OK, at the end.
             Me.DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
         End If
