@@ -143,16 +143,14 @@ Public Class JobTests
         ui(Sub() click(dk.cmd_play))
         Assert.Equal(WMPPlayState.wmppsPlaying, ui(Function() player.playState))
         Assert.True(ui(Function() player.Ctlcontrols.currentPosition) >= held)
-        ' Each step is read at once, before a short track can end and move on by itself.
+        ' Both steps are taken and read at once, before a short track can end and move on by itself.
         Dim at As Integer = ui(Function() album.Listfilespath.SelectedIndex)
-        Assert.Equal((at + 1) Mod 3, ui(Function()
-                                            click(dk.cmd_next)
-                                            Return album.Listfilespath.SelectedIndex
-                                        End Function))
-        Assert.Equal({at.ToString(), Path.Combine(music, "b.MP3")}, ui(Function()
-                                                                          click(dk.cmd_last)
-                                                                          Return {album.listfilesname.SelectedIndex.ToString(), player.URL}
-                                                                      End Function))
+        Assert.Equal({((at + 1) Mod 3).ToString(), at.ToString(), Path.Combine(music, "b.MP3")}, ui(Function()
+                                                                                                       click(dk.cmd_next)
+                                                                                                       Dim stepped As String = album.Listfilespath.SelectedIndex.ToString()
+                                                                                                       click(dk.cmd_last)
+                                                                                                       Return {stepped, album.listfilesname.SelectedIndex.ToString(), player.URL}
+                                                                                                   End Function))
         ui(Sub() click(dk.cmd_stop))
         Assert.Equal(WMPPlayState.wmppsStopped, ui(Function() player.playState))
         Assert.False(ui(Function() f.Manhinh.trangthaimedia.Enabled))

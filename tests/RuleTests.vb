@@ -15,17 +15,23 @@ Public Class RuleTests
         showtree(music)
         Dim said As New List(Of String)
         Dim stayed As New List(Of Boolean)
-        answer("taoalbum", Sub(dialog As vcd2.taoalbum)
-                               For Each name In {"", "Jazz"}
+        Dim making As IAsyncResult = f.BeginInvoke(New Action(Sub() click(tree.Picturebutton1)))
+        For Each name In {"", "Jazz"}
+            Dim text = message(DialogResult.OK)
+            answer("taoalbum", Sub(dialog As vcd2.taoalbum)
                                    dialog.tbox_tenalbum.Text = name
-                                   Dim text = message(DialogResult.OK)
                                    dialog.cmdbt_OK.PerformClick()
-                                   said.Add(text())
-                                   stayed.Add(dialog.DialogResult = DialogResult.None)
-                               Next
-                               dialog.cmdbt_cancel.PerformClick()
-                           End Sub)
-        ui(Sub() click(tree.Picturebutton1))
+                               End Sub)
+            Dim until As Date = Now.AddSeconds(20)
+            While text() Is Nothing AndAlso Now < until
+                Thread.Sleep(20)
+            End While
+            said.Add(text())
+            Thread.Sleep(300)
+            stayed.Add(Application.OpenForms.OfType(Of vcd2.taoalbum).Any(Function(d) d.Visible))
+        Next
+        answer("taoalbum", Sub(dialog As vcd2.taoalbum) dialog.cmdbt_cancel.PerformClick())
+        Assert.True(making.AsyncWaitHandle.WaitOne(20000))
         Assert.Equal({True, True}, stayed)
         Assert.Equal(2, said.Where(Function(t) t IsNot Nothing).Distinct().Count())
         Assert.Single(XDocument.Load("data.xml").Descendants("albumname").Where(Function(n) n.Value = "Jazz"))
