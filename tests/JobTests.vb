@@ -31,16 +31,11 @@ Public Class JobTests
         Assert.NotNull(ui(Function() f.Region))
 
         Dim fresh As String = Path.Combine(folder, "fresh")
-        Using started As Process = launch(fresh)
-            Try
-                waitfile(Path.Combine(fresh, "data.xml"))
-                Thread.Sleep(500)
-                Assert.False(started.HasExited)
-                Assert.Empty(XDocument.Load(Path.Combine(fresh, "data.xml")).Root.Elements())
-            Finally
-                If Not started.HasExited Then started.Kill()
-            End Try
-        End Using
+        launch(fresh, Sub(started)
+                          Thread.Sleep(500)
+                          Assert.False(started.HasExited)
+                          Assert.Empty(XDocument.Load(Path.Combine(fresh, "data.xml")).Root.Elements())
+                      End Sub)
     End Sub
 
     <Fact> Public Sub J02_folder_tree_lists_media_files_and_goes_back_to_the_albums()
@@ -282,18 +277,13 @@ Public Class JobTests
     End Sub
 
     <Fact> Public Sub J17_the_exit_button_ends_the_program()
-        Using started As Process = launch(Path.Combine(folder, "exit"))
-            Try
-                ' data.xml is written at load; the window shows just after.
-                waitfile(Path.Combine(folder, "exit", "data.xml"))
-                Thread.Sleep(2000)
-                Assert.False(started.HasExited)
-                pointerclick(exitpoint)
-                Assert.True(started.WaitForExit(10000))
-            Finally
-                If Not started.HasExited Then started.Kill()
-            End Try
-        End Using
+        launch(Path.Combine(folder, "exit"), Sub(started)
+                                                 ' The window shows just after load.
+                                                 Thread.Sleep(2000)
+                                                 Assert.False(started.HasExited)
+                                                 pointerclick(exitpoint)
+                                                 Assert.True(started.WaitForExit(10000))
+                                             End Sub)
     End Sub
 
     <Fact> Public Sub J18_clicking_the_screen_or_the_picture_opens_the_site()

@@ -240,12 +240,22 @@ Public Module Program
         End While
     End Sub
 
-    ''' <summary>Starts vcd2.exe as a process in a new, empty working folder.</summary>
-    Public Function launch(workfolder As String) As Process
+    ''' <summary>
+    ''' Starts vcd2.exe as a process in a new, empty working folder, waits for the data.xml it writes
+    ''' at load, hands it on and ends it if it is still running.
+    ''' </summary>
+    Public Sub launch(workfolder As String, use As Action(Of Process))
         Directory.CreateDirectory(workfolder)
         Dim start As New ProcessStartInfo("mono", """" & GetType(vcd2.fmain).Assembly.Location & """")
         start.WorkingDirectory = workfolder
         start.UseShellExecute = False
-        Return Process.Start(start)
-    End Function
+        Using started As Process = Process.Start(start)
+            Try
+                waitfile(Path.Combine(workfolder, "data.xml"))
+                use(started)
+            Finally
+                If Not started.HasExited Then started.Kill()
+            End Try
+        End Using
+    End Sub
 End Module
