@@ -140,8 +140,9 @@ Public Class fmain
     Private Sub kiemtraphim_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kiemtraphim.Tick
 
         ' Polling only runs while this window is active, so keys pressed in other programs are
-        ' ignored.
-        If Me.chodungphim = False Then Exit Sub
+        ' ignored. A window disabled under its own modal dialog is not active either: Mono raises
+        ' no Deactivate for it.
+        If Me.chodungphim = False Or Me.Enabled = False Then Exit Sub
         ' GetAsyncKeyState is polled for F5 (116) and M (77), and any nonzero return counts as
         ' pressed.
         If GetAsyncKeyState(116) Then

@@ -134,4 +134,15 @@ Public Class RuleTests
            End Sub)
         Assert.Equal({0, 1, 1, 0}, steps)
     End Sub
+
+    <Fact> Public Sub Keys_are_ignored_while_the_album_dialog_is_over_the_window()
+        Dim muted As Boolean = ui(Function() player.settings.mute)
+        Dim editing As IAsyncResult = f.BeginInvoke(New Action(Sub() click(row("Jazz").edit)))
+        wait(Function() Application.OpenForms.OfType(Of vcd2.taoalbum).Any(Function(d) d.Visible))
+        Dim held As Exception = Record.Exception(Sub() key(AscW("m"c), Function() player.settings.mute <> muted))
+        answer("taoalbum", Sub(dialog As vcd2.taoalbum) dialog.cmdbt_cancel.PerformClick())
+        Assert.True(editing.AsyncWaitHandle.WaitOne(20000))
+        Assert.IsType(Of TimeoutException)(held)
+        key(AscW("m"c), Function() player.settings.mute <> muted)
+    End Sub
 End Class
