@@ -14,6 +14,8 @@ Public Class fmain
     Public Const HTCAPTION = 2
     Public Const HTCLIENT = 1
     Public chodungphim As Boolean = True
+    ' F5 and M as the last poll found them, so a held key counts once.
+    Dim f5_cu, m_cu As Boolean
     Private Sub Movewindow1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Movewindow_titlebar.MouseEnter
         Movewindow_titlebar.BackgroundImage = My.Resources.tieude2
     End Sub
@@ -144,8 +146,9 @@ Public Class fmain
         ' no Deactivate for it.
         If Me.chodungphim = False Or Me.Enabled = False Then Exit Sub
         ' GetAsyncKeyState is polled for F5 (116) and M (77), and any nonzero return counts as
-        ' pressed.
-        If GetAsyncKeyState(116) Then
+        ' down. A key acts once, at the first poll that finds it down.
+        Dim f5 As Boolean = GetAsyncKeyState(116)
+        If f5 And Not f5_cu Then
             If Me.fullmh = False Then
                 daymanhinh()
                 Me.fullmh = True
@@ -155,13 +158,16 @@ Public Class fmain
             End If
 
         End If
+        f5_cu = f5
 
         ' Mute only flips while the window is visible.
-        If GetAsyncKeyState(77) Then
+        Dim m As Boolean = GetAsyncKeyState(77)
+        If m And Not m_cu Then
             If Me.Visible = True Then
                 Me.Manhinh.player.settings.mute = Not Me.Manhinh.player.settings.mute
             End If
         End If
+        m_cu = m
 
         ' In full screen the control row shows when the mouse is within 90 pixels of the screen
         ' bottom and hides above that. On a 1080 high screen it shows at Y 990 or more and hides

@@ -239,14 +239,16 @@ Public Class JobTests
         Assert.Equal(windowed, ui(Function() f.Bounds))
         Assert.False(ui(Function() f.SplitContainer1.Panel2Collapsed))
 
-        key(&HFFC2, Function() f.Bounds <> windowed)
+        ' Held over several polls, F5 switches once.
+        key(&HFFC2, Function() f.Bounds <> windowed, 500)
         Assert.Equal(0, ui(Function() f.Left))
         key(&HFFC2, Function() f.Bounds = windowed)
     End Sub
 
     <Fact> Public Sub J15_the_M_key_flips_mute()
         Dim muted As Boolean = ui(Function() player.settings.mute)
-        key(AscW("m"c), Function() player.settings.mute <> muted)
+        ' Held over several polls, M flips it once.
+        key(AscW("m"c), Function() player.settings.mute <> muted, 500)
     End Sub
 
     <Fact> Public Sub J16_the_title_bar_moves_the_window_and_the_grip_resizes_it()

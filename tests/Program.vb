@@ -207,16 +207,26 @@ Public Module Program
         Return x11
     End Function
 
-    ''' <summary>Holds a key down on the X server until the program has seen it.</summary>
-    Public Sub key(keysym As Integer, seen As Func(Of Boolean))
+    ''' <summary>
+    ''' Holds a key down on the X server until the program has seen it, and then for held milliseconds
+    ''' more, over which what it saw must stand; then lets it go.
+    ''' </summary>
+    Public Sub key(keysym As Integer, seen As Func(Of Boolean), Optional held As Integer = 0)
         Dim code As Integer = XKeysymToKeycode(display(), New IntPtr(keysym))
         XTestFakeKeyEvent(display(), code, True, IntPtr.Zero)
         XFlush(display())
         Try
             wait(seen)
+            Dim until As Date = Now.AddMilliseconds(held)
+            While Now < until
+                Assert.True(ui(seen))
+                Thread.Sleep(20)
+            End While
         Finally
             XTestFakeKeyEvent(display(), code, False, IntPtr.Zero)
             XFlush(display())
+            ' The program polls keys: its next poll finds this one up.
+            Thread.Sleep(200)
         End Try
     End Sub
 
