@@ -171,9 +171,14 @@ Public Class ttientrinh
                 conchay.Left -= clickx - e.X
             End If
         End If
-        ' Only the right end is held here, and reaching it ends the drag.
+        ' Reaching the right end ends the drag.
         If conchay.Left + conchay.Width > Me.Width Then ''gioi han phai chuot
             conchay.Left = Me.Width - conchay.Width
+            dragging = False
+        End If
+        ' On the left the thumb's right edge, which marks the value, stops at 0.
+        If conchay.Left + conchay.Width < 0 Then ''gioi han trai chuot
+            conchay.Left = -conchay.Width
             dragging = False
         End If
         Me.Invalidate()

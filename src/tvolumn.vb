@@ -231,6 +231,11 @@ Public Class tvolumn
             conchay.Left = Me.Width - conchay.Width
             dragging = False
         End If
+        ' On the left the thumb's right edge, which marks the value, stops at 0.
+        If conchay.Left + conchay.Width < 0 Then ''gioi han trai chuot
+            conchay.Left = -conchay.Width
+            dragging = False
+        End If
         ' This runs on every move over the thumb, dragging or not. Without a drag the thumb stays
         ' put, so the same volume is sent again.
         Dim ptram As Integer = (conchay.Left + conchay.Width) / Me.Width * ptvt

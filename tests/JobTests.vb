@@ -180,6 +180,13 @@ Public Class JobTests
            End Sub)
         Dim expected As Double = ui(Function() (thumb.Left + thumb.Width) / f.Ttientrinh1.Width * 10)
         Assert.InRange(ui(Function() player.Ctlcontrols.currentPosition), expected - 0.5, expected + 0.5)
+        ' Dragged past the left edge, the thumb stops at the start.
+        ui(Sub()
+               raise(thumb, "MouseDown", mouse(5, 5))
+               raise(thumb, "MouseMove", mouse(5 - f.Ttientrinh1.Width, 5))
+               raise(thumb, "MouseUp", mouse(5, 5))
+           End Sub)
+        Assert.InRange(ui(Function() player.Ctlcontrols.currentPosition), 0, 0.5)
     End Sub
 
     <Fact> Public Sub J12_clicking_or_dragging_the_volume_bar_sets_the_volume()
@@ -194,6 +201,13 @@ Public Class JobTests
         Dim expected As Integer = ui(Function() CInt((bar.conchay.Left + bar.conchay.Width) / bar.Width * 100))
         Assert.InRange(ui(Function() player.settings.volume), expected - 2, expected + 2)
         ui(Sub() raise(bar.conchay, "MouseUp", mouse(2, 2)))
+        ' Dragged past the left edge, the thumb stops at the lowest volume.
+        ui(Sub()
+               raise(bar.conchay, "MouseDown", mouse(2, 2))
+               raise(bar.conchay, "MouseMove", mouse(2 - bar.Width, 2))
+               raise(bar.conchay, "MouseUp", mouse(2, 2))
+           End Sub)
+        Assert.InRange(ui(Function() player.settings.volume), 0, 1)
     End Sub
 
     <Fact> Public Sub J13_audio_shows_the_album_pictures_drifting_and_video_hides_them()
