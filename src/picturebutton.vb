@@ -59,6 +59,8 @@ Partial Public Class picturebutton
 
     End Property
     Dim mousein As Boolean = False
+    ' The shift taken at MouseDown, given back at MouseUp.
+    Dim buoc As Integer
     ''' <summary>
     ''' Setting this does not repaint, so the outline appears on the next Paint.
     ''' </summary>
@@ -94,11 +96,11 @@ Partial Public Class picturebutton
     Private Sub picturebutton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         BackgroundImage = PictureMouseDown
         If cathinhtron_ Then
-            ' Shift down by a tenth of the current height before shrinking, so MouseUp can undo
-            ' the shift with the restored height. "/" gives a Double that is rounded on
-            ' assignment, so at height 94 Top moves 9 and the height becomes 85.
-            Top += Height / 10
-            Height = Height / 10 * 9
+            ' Shift down and shrink by a tenth of the height, rounded once and kept, so MouseUp
+            ' gives back exactly the same: at height 94 Top moves 9 and the height becomes 85.
+            buoc = Height / 10
+            Top += buoc
+            Height -= buoc
             votron()
 
         End If
@@ -118,10 +120,9 @@ Partial Public Class picturebutton
         BackgroundImage = PictureMouseIn
 
         If cathinhtron_ Then
-            ' Restore the height first so the shift back uses the same tenth as MouseDown: 85
-            ' gives 94, and Top moves back 9.
-            Height = Height / 9 * 10
-            Top -= Height / 10
+            ' The step kept at MouseDown: 85 gives 94, and Top moves back 9.
+            Height += buoc
+            Top -= buoc
             votron()
         End If
 

@@ -109,6 +109,15 @@ Public Class RuleTests
         Next
     End Sub
 
+    <Fact> Public Sub A_round_button_pressed_and_released_is_back_in_its_place_and_size()
+        ui(Sub()
+               Dim button As New vcd2.picturebutton With {.cathinhtron = True, .Bounds = New Rectangle(0, 11, 60, 95)}
+               raise(button, "MouseDown", mouse(5, 5))
+               raise(button, "MouseUp", mouse(5, 5))
+               Assert.Equal(New Rectangle(0, 11, 60, 95), button.Bounds)
+           End Sub)
+    End Sub
+
     <Fact> Public Sub File_filters_take_their_extensions_in_any_case()
         showtree(mixed)
         Assert.Equal({"1.dat", "2.Mp3", "3.AVI", "4.wma", "5.mp4", "6.WMV", "7.mpg"}, ui(Function() items(tree.Listfiles)).OrderBy(Function(n) Val(n)))
