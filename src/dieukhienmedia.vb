@@ -34,7 +34,11 @@ Public Class dieukhienmedia
         gp.AddEllipse(gtr * 2, 0, gtr, i)
         gp.AddEllipse(gtr * 3, 0, gtr, i)
         gp.CloseAllFigures()
+        ' The path and the region this one replaces are released at once.
+        Dim vungcu As Region = Me.Region
         Me.Region = New System.Drawing.Region(gp)
+        gp.Dispose()
+        If vungcu IsNot Nothing Then vungcu.Dispose()
     End Sub
     'Sự kiện khi dừng media
     Public Sub userstop()

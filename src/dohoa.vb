@@ -6,6 +6,7 @@ Module dohoa
         Dim bmp As New Bitmap(section.Width, section.Height)
         Dim g As Graphics = Graphics.FromImage(bmp)
         g.DrawImage(source, 0, 0, section, GraphicsUnit.Pixel)
+        g.Dispose()
         Return bmp
     End Function
 End Module

@@ -80,7 +80,9 @@ Public Class manhinh
     ''' index-1 and then stepping forward one.
     ''' </summary>
     Public Sub doianh(ByVal index As Integer)
+        ' The picture shown before is released as each one replaces it.
         If Listpicture.Items.Count = 0 Then
+            If PictureBox1.BackgroundImage IsNot Nothing Then PictureBox1.BackgroundImage.Dispose()
             PictureBox1.BackgroundImage = My.Resources.nenmh
         End If
         If index < Listpicture.Items.Count - 1 And index >= 0 Then
@@ -104,6 +106,7 @@ Public Class manhinh
             End Try
         End If
         Me.doikichthuocanh(img.Size.Width, img.Size.Height)
+        If PictureBox1.BackgroundImage IsNot Nothing Then PictureBox1.BackgroundImage.Dispose()
         PictureBox1.BackgroundImage = img
     End Sub
 

@@ -78,8 +78,12 @@ Public Class tvolumn
             drawArea.Y = 0
             drawArea.Height = PictureBox1.Image.Height
             drawArea.Width = (PictureBox1.Image.Width / ptvt) * pmandcon
+            ' Both the copy and the crop are released once drawn.
+            Dim goc As Bitmap = ima
             ima = dohoa.CropImage(ima, drawArea)
+            goc.Dispose()
             e.Graphics.DrawImage(ima, 0, 0, vitrideremahinh, Me.Height)
+            ima.Dispose()
 
         End If
 
