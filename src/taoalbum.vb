@@ -23,9 +23,8 @@ Public Class taoalbum
         If thisdataset.Tables("album").Rows.Count > 0 Then
             Dim ix As Integer
             ix = timalbum(tbox_tenalbum.Text)
-            ' A name already in use is rejected only when adding; editing can keep a matching
-            ' name.
-            If ix > -1 AndAlso albumId = -1 Then
+            ' A name already in use is rejected unless it is the name of the album being edited.
+            If ix > -1 AndAlso ix <> albumId Then
                 MsgBox("Tên Album đã có xin đặt lại tên khác")
                 Me.DialogResult = Windows.Forms.DialogResult.None
                 Exit Sub
@@ -48,8 +47,9 @@ Public Class taoalbum
 
 
         Catch
-            ' Errors only show a message; the dialog still closes as OK and saves.
+            ' Errors show a message and keep the form open, with nothing saved.
             MsgBox("Lỗi Trong thao tác nhập sửa Album")
+            Exit Sub
         End Try
         Me.DialogResult = Windows.Forms.DialogResult.OK
         ghidulieu()
