@@ -24,10 +24,10 @@ Public Class hinhanhbay
     Private Sub hinhvuong(ByVal l As Integer, ByVal t As Integer, ByVal w As Integer, ByVal h As Integer)
         Dim gp1 As New GraphicsPath()
 
-        gp1.AddLine(l, t, w, t)
-        gp1.AddLine(w, t, w, h)
-        gp1.AddLine(w, h, l, h)
-        gp1.AddLine(l, h, l, t)
+        gp1.AddLine(l, t, l + w, t)
+        gp1.AddLine(l + w, t, l + w, t + h)
+        gp1.AddLine(l + w, t + h, l, t + h)
+        gp1.AddLine(l, t + h, l, t)
 
         gp1.CloseAllFigures()
         Me.Region = New Region(gp1)

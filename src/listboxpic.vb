@@ -107,7 +107,7 @@ Public Class listboxpic
 
     Public Sub additem(ByVal abname As String, ByVal mpath As String, ByVal ppath As String, ByVal dt As DataSet)
         Dim moi As New itembutton
-        moi.dtset = dt
+        Dtset_ = dt
         Me.AutoScroll = False
         moi.Width = Me.Width - 20
         ' Rows are stacked by count, so the third row starts at 2 × 26 = 52.
