@@ -149,9 +149,9 @@ Public Class fmain
         ' ignored. A window disabled under its own modal dialog is not active either: Mono raises
         ' no Deactivate for it.
         If Me.chodungphim = False Or Me.Enabled = False Then Exit Sub
-        ' GetAsyncKeyState is polled for F5 (116) and M (77), and any nonzero return counts as
-        ' down. A key acts once, at the first poll that finds it down.
-        Dim f5 As Boolean = GetAsyncKeyState(116)
+        ' GetAsyncKeyState is polled for F5 and M, and any nonzero return counts as down. A key
+        ' acts once, at the first poll that finds it down.
+        Dim f5 As Boolean = GetAsyncKeyState(Keys.F5)
         If f5 And Not f5_cu Then
             If Me.fullmh = False Then
                 daymanhinh()
@@ -165,7 +165,7 @@ Public Class fmain
         f5_cu = f5
 
         ' Mute only flips while the window is visible.
-        Dim m As Boolean = GetAsyncKeyState(77)
+        Dim m As Boolean = GetAsyncKeyState(Keys.M)
         If m And Not m_cu Then
             If Me.Visible = True Then
                 Me.Manhinh.player.settings.mute = Not Me.Manhinh.player.settings.mute
