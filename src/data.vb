@@ -66,13 +66,11 @@ Module data
     End Sub
     'Tìm album theo tên player
     Public Function timalbum(ByVal abname As String) As Integer
-        Dim i As Integer = -1
-        Dim find As Boolean = False
+        Dim i As Integer
         If thisdataset.Tables("album").Rows.Count > 0 Then
             For i = 0 To thisdataset.Tables("album").Rows.Count - 1
                 ' The first matching name wins, and -1 means not found.
                 If thisdataset.Tables("album").Rows(i).Item("albumname") = abname Then
-                    find = True
                     Return i
                 End If
             Next

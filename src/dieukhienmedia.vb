@@ -24,15 +24,14 @@ Public Class dieukhienmedia
         cmd_pause.Height = cmd_last.Width
         cmd_next.Height = cmd_last.Width
         cmd_stop.Height = cmd_last.Width
-        Dim gtr, i As Integer
+        Dim gtr As Integer
         gtr = cmd_last.Width
-        i = gtr
         ' Four circles at x = 0, 35, 70 and 105 for a width of 35. The region clips everything
         ' outside them, making the control round and see-through.
-        gp.AddEllipse(0, 0, gtr, i)
-        gp.AddEllipse(gtr * 1, 0, gtr, i)
-        gp.AddEllipse(gtr * 2, 0, gtr, i)
-        gp.AddEllipse(gtr * 3, 0, gtr, i)
+        gp.AddEllipse(0, 0, gtr, gtr)
+        gp.AddEllipse(gtr * 1, 0, gtr, gtr)
+        gp.AddEllipse(gtr * 2, 0, gtr, gtr)
+        gp.AddEllipse(gtr * 3, 0, gtr, gtr)
         gp.CloseAllFigures()
         ' The path and the region this one replaces are released at once.
         Dim vungcu As Region = Me.Region

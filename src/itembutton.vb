@@ -4,7 +4,7 @@ Imports vcd2.data
 ''' other rows when clicked.
 ''' </summary>
 Public Class itembutton
-    Private selected_ As Object
+    Private selected_ As Boolean
     Public mediapath As String, albumname As String, picturepath As String
     Private Dtset_ As DataSet
     Private manhinh_ As manhinh, listfilesname_, listfilespath_, listpicture_ As ListBox
@@ -163,7 +163,7 @@ Public Class itembutton
         Dim fnt As Font = Me.Parent.Font
         ' The name is drawn 10 pixels in and a third of the way down. This needs a Parent for its
         ' font.
-        e.Graphics.DrawString(albumname, fnt, Brushes.Black, 10, CType(Me.Height, Single) / 3)
+        e.Graphics.DrawString(albumname, fnt, Brushes.Black, 10, Me.Height / 3)
     End Sub
 
     Private Sub delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles delete.Click
@@ -179,12 +179,9 @@ Public Class itembutton
         Dim index As Integer = timalbum(albumname)
         ' A negative index means no row matched this name, and the dialog is not opened.
         If (index > -1) Then
-            Dim tenalbum As String = thisdataset.Tables("album").Rows(index).Item("albumname")
-            Dim picturepath As String = thisdataset.Tables("album").Rows(index).Item("picturepath")
-            Dim mediapath As String = thisdataset.Tables("album").Rows(index).Item("mediapath")
-            taoalbum.tbox_tenalbum.Text = tenalbum
-            taoalbum.tbox_thumucanh.Text = picturepath
-            taoalbum.tbox_thumucnhac.Text = mediapath
+            taoalbum.tbox_tenalbum.Text = thisdataset.Tables("album").Rows(index).Item("albumname")
+            taoalbum.tbox_thumucanh.Text = thisdataset.Tables("album").Rows(index).Item("picturepath")
+            taoalbum.tbox_thumucnhac.Text = thisdataset.Tables("album").Rows(index).Item("mediapath")
             taoalbum.albumId = index
             If taoalbum.ShowDialog = DialogResult.OK Then
                 docdanhsach_album(Me.Parent)

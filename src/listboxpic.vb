@@ -72,7 +72,7 @@ Public Class listboxpic
         For i = 0 To Me.Controls.Count - 1
             CType(Me.Controls.Item(i), itembutton).selected = False
             CType(Me.Controls.Item(i), itembutton).nen.selected = False
-            CType(Me.Controls.Item(i), itembutton).Refresh()
+            Me.Controls.Item(i).Refresh()
         Next
     End Sub
     Public Sub clearlist()
@@ -99,7 +99,7 @@ Public Class listboxpic
         Dim i As Integer
         For i = 0 To Me.Controls.Count - 1
 
-            CType(Me.Controls.Item(i), itembutton).Width = wi
+            Me.Controls.Item(i).Width = wi
         Next
 
 
