@@ -16,13 +16,13 @@ Public Class tvolumn
     Private anhnenmouse_ As Image
     Private anhnenmoved_ As Image
 
-    Private Sub ttientrinh_DockChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DockChanged
+    Private Sub tvolumn_DockChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DockChanged
         conchay.Height = Me.Height
         conchay.Width = conchay.Height
         Me.Invalidate()
     End Sub
 
-    Private Sub ttientrinh_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
+    Private Sub tvolumn_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
         conchay.Left = e.X - conchay.Width
         ' Sets the volume whatever the play state. Example: Width 316, ptvt 314, max 100, min 0,
         ' click at 158: ptram 157, volume 50.
@@ -33,7 +33,7 @@ Public Class tvolumn
         manhinh_.player.settings.volume = curent
         Me.Invalidate()
     End Sub
-    Private Sub ttientrinh_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
+    Private Sub tvolumn_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
         ' From the first resize the scale follows the pixel width. Until then ptvt keeps its
         ' default of 100.
         ptvt = Me.Width - 2
@@ -64,7 +64,7 @@ Public Class tvolumn
         ' Add any initialization after the InitializeComponent() call.
 
     End Sub
-    Private Sub ttientrinh_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub tvolumn_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         Dim drawArea As New Rectangle
         ' The strip is drawn only once the thumb has left the far-left spot. The crop width is the
         ' image width times the thumb centre's share of ptvt, and the crop is then stretched to
@@ -161,11 +161,11 @@ Public Class tvolumn
     ''' <summary>
     ''' Only the background swaps here; the thumb's skin stays fixed.
     ''' </summary>
-    Private Sub ttientrinh_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
+    Private Sub tvolumn_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
         Me.BackgroundImage = anhnenmouse_
     End Sub
 
-    Private Sub ttientrinh_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseLeave
+    Private Sub tvolumn_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseLeave
         Me.BackgroundImage = anhnen_
     End Sub
 
@@ -174,7 +174,7 @@ Public Class tvolumn
     ''' anhnenmoved is copied into PictureBox1 only here, so setting it later does not change the
     ''' strip.
     ''' </summary>
-    Private Sub ttientrinh_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub tvolumn_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If anhnen Is Nothing Then
             Me.BackgroundImage = My.Resources.nentruot
             anhnen_ = My.Resources.nentruot
