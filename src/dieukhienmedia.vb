@@ -33,11 +33,7 @@ Public Class dieukhienmedia
         gp.AddEllipse(gtr * 2, 0, gtr, gtr)
         gp.AddEllipse(gtr * 3, 0, gtr, gtr)
         gp.CloseAllFigures()
-        ' The path and the region this one replaces are released at once.
-        Dim vungcu As Region = Me.Region
-        Me.Region = New System.Drawing.Region(gp)
-        gp.Dispose()
-        If vungcu IsNot Nothing Then vungcu.Dispose()
+        dohoa.SetRegion(Me, gp)
     End Sub
     'Sự kiện khi dừng media
     Public Sub userstop()

@@ -9,4 +9,15 @@ Module dohoa
         g.Dispose()
         Return bmp
     End Function
+
+    ''' <summary>
+    ''' Cuts the control to the path, then releases the path and the region it replaced: Mono's
+    ''' Region setter keeps the old one.
+    ''' </summary>
+    Sub SetRegion(ByVal control As Control, ByVal path As Drawing2D.GraphicsPath)
+        Dim vungcu As Region = control.Region
+        control.Region = New Region(path)
+        path.Dispose()
+        If vungcu IsNot Nothing Then vungcu.Dispose()
+    End Sub
 End Module

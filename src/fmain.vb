@@ -64,11 +64,7 @@ Public Class fmain
         goidcl.AddCurve(New Point() {New Point(10, Me.Height), New Point(3, Me.Height - 3), New Point(0, Me.Height - 10)}) 'góctráidưới
         goidcl.AddLine(New Point(0, Me.Height - 10), New Point(0, 3))                                  'trái
         goidcl.CloseAllFigures()
-        ' The path and the region this one replaces are released at once.
-        Dim vungcu As Region = Me.Region
-        Me.Region = New Region(goidcl)
-        goidcl.Dispose()
-        If vungcu IsNot Nothing Then vungcu.Dispose()
+        dohoa.SetRegion(Me, goidcl)
     End Sub
 #End Region
 

@@ -71,11 +71,7 @@ Partial Public Class picturebutton
         ' Drawing and clicks outside this oval are cut off by the Region.
         gp.AddEllipse(0, 0, Width, Height)
         gp.CloseAllFigures()
-        ' The path and the region this one replaces are released at once.
-        Dim vungcu As Region = Region
-        Region = New Region(gp)
-        gp.Dispose()
-        If vungcu IsNot Nothing Then vungcu.Dispose()
+        dohoa.SetRegion(Me, gp)
     End Sub
 
     Private Sub picturebutton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
