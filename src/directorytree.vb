@@ -43,7 +43,7 @@ Public Class directorytree
     ''' with whatever children were added.
     ''' </summary>
     Private Sub fill(ByVal dirnode As TreeNode)
-        Dim di As New IO.DirectoryInfo(dirnode.FullPath.Replace(Treefiles.PathSeparator & Treefiles.PathSeparator, Treefiles.PathSeparator))
+        Dim di As New IO.DirectoryInfo(duongdan(dirnode))
         Dim chdi As IO.DirectoryInfo
         Dim child As TreeNode
         Try
@@ -59,6 +59,14 @@ Public Class directorytree
         End Try
     End Sub
 
+
+    ''' <summary>
+    ''' The folder a node stands for. Drive nodes end in a separator, so FullPath doubles it, e.g.
+    ''' "C:\" + "\" + "Music" gives "C:\\Music", or "/" + "/" + "home" gives "//home".
+    ''' </summary>
+    Private Function duongdan(ByVal node As TreeNode) As String
+        Return node.FullPath.Replace(Treefiles.PathSeparator & Treefiles.PathSeparator, Treefiles.PathSeparator)
+    End Function
 
     ''' <summary>
     ''' Drives are filled one level at load, so their subfolders appear at once.
@@ -99,9 +107,7 @@ Public Class directorytree
         Dim KL, chiso As String
         Dim dir() As String
         Try
-            ' Drive nodes end in a separator, so FullPath doubles it, e.g. "C:\" + "\" + "Music"
-            ' gives "C:\\Music", or "/" + "/" + "home" gives "//home".
-            dir = IO.Directory.GetFiles(Me.Treefiles.SelectedNode.FullPath.Replace(Treefiles.PathSeparator & Treefiles.PathSeparator, Treefiles.PathSeparator))
+            dir = IO.Directory.GetFiles(duongdan(Me.Treefiles.SelectedNode))
             For Each chiso In dir
                 ' Extensions are upper-cased so ".mp3" and ".MP3" both match.
                 KL = IO.Path.GetExtension(chiso).ToUpper
@@ -160,7 +166,7 @@ Public Class directorytree
     Private Sub cnd_luualbum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Picturebutton1.Click
         taoalbum.dtset = fmain.DataSet1
         Try
-            taoalbum.tbox_thumucnhac.Text = Treefiles.SelectedNode.FullPath.Replace(Treefiles.PathSeparator & Treefiles.PathSeparator, Treefiles.PathSeparator)
+            taoalbum.tbox_thumucnhac.Text = duongdan(Treefiles.SelectedNode)
             taoalbum.albumId = -1
             ' The album name defaults to the last folder in the path.
             taoalbum.tbox_tenalbum.Text = IO.Path.GetFileName(taoalbum.tbox_thumucnhac.Text)
